@@ -1,0 +1,42 @@
+Imports System.Xml
+
+Public Module clsLanguage
+    Dim document As New Xml.XmlDocument
+    Dim Language As String
+
+    Public Function GetResource(ByVal ResourceName As String) As String
+        Dim objXmlReader As XmlNodeReader
+        Dim StrMessage As String
+        StrMessage = Nothing
+
+        objXmlReader = New XmlNodeReader(document)
+
+        ' Returns the first node named ResourceName, or Nothing when none matches or no language
+        ' was loaded.
+        While objXmlReader.Read
+            If objXmlReader.Name = ResourceName Then
+                StrMessage = objXmlReader.GetAttribute("text")
+                Return StrMessage
+            End If
+        End While
+        Return StrMessage
+    End Function
+    Public Sub SetLanguage(ByVal Language As String)
+        ' Load errors are swallowed, so callers get no signal.
+        On Error GoTo L0
+        document.XmlResolver = Nothing
+        ' Names other than these two load nothing.
+        If Language = "Romana" Then
+            document.Load(App_Path() & "\Language\romana.xml")
+        End If
+        If Language = "English" Then
+            document.Load(App_Path() & "\Language\english.xml")
+        End If
+        Exit Sub
+L0:
+    End Sub
+    Public Function App_Path() As String
+        Return AppDomain.CurrentDomain.BaseDirectory
+    End Function
+
+End Module
