@@ -23,7 +23,7 @@ Public Module clsLanguage
     End Function
     Public Sub SetLanguage(ByVal Language As String)
         ' Load errors are swallowed, so callers get no signal.
-        On Error GoTo L0
+        On Error GoTo LoadError
         document.XmlResolver = Nothing
         ' Names other than these two load nothing.
         If Language = "Romana" Then
@@ -33,7 +33,7 @@ Public Module clsLanguage
             document.Load(App_Path() & "\Language\english.xml")
         End If
         Exit Sub
-L0:
+LoadError:
     End Sub
     Public Function App_Path() As String
         Return AppDomain.CurrentDomain.BaseDirectory
