@@ -6,8 +6,6 @@ Public Module clsLanguage
 
     Public Function GetResource(ByVal ResourceName As String) As String
         Dim objXmlReader As XmlNodeReader
-        Dim StrMessage As String
-        StrMessage = Nothing
 
         objXmlReader = New XmlNodeReader(document)
 
@@ -15,11 +13,10 @@ Public Module clsLanguage
         ' was loaded.
         While objXmlReader.Read
             If objXmlReader.Name = ResourceName Then
-                StrMessage = objXmlReader.GetAttribute("text")
-                Return StrMessage
+                Return objXmlReader.GetAttribute("text")
             End If
         End While
-        Return StrMessage
+        Return Nothing
     End Function
     Public Sub SetLanguage(ByVal Language As String)
         ' Load errors are swallowed, so callers get no signal.
